@@ -610,7 +610,6 @@ Partial Class Form1
         Me.Button4.TabIndex = 26
         Me.Button4.Text = "مدیریت پایگاه داده"
         Me.Button4.UseVisualStyleBackColor = True
-        Me.Button4.Visible = False
         '
         'Button3
         '
@@ -851,7 +850,6 @@ Partial Class Form1
         Me.ToolStripMenuItem9.Name = "ToolStripMenuItem9"
         Me.ToolStripMenuItem9.Size = New System.Drawing.Size(167, 22)
         Me.ToolStripMenuItem9.Text = "پایگاههای آنلاین"
-        Me.ToolStripMenuItem9.Visible = False
         '
         'ToolStripMenuItem10
         '
