@@ -28,7 +28,8 @@ Namespace Report
     Public Class StiReport
         Inherits Component
 
-        Friend Const PageWidth As Integer = 794, PageHeight As Integer = 1123, Margin As Integer = 38
+        ''' <summary>A4 in pixels at 96 dpi; pages are drawn at Scale times that resolution.</summary>
+        Friend Const PageWidth As Integer = 794, PageHeight As Integer = 1123, Margin As Integer = 38, Scale As Integer = 2
 
         Private _reportSource As String
         Private _components As New List(Of Components.StiComponent)
@@ -94,7 +95,7 @@ Namespace Report
             End Get
         End Property
 
-        ''' <summary>The rendered pages, A4 at 96 dpi.</summary>
+        ''' <summary>The rendered pages, A4 at 192 dpi.</summary>
         Public ReadOnly Property RenderedPages As List(Of Bitmap)
             Get
                 If _pages Is Nothing Then Render()
@@ -162,8 +163,11 @@ Namespace Report
         End Property
 
         Private Sub NewPage()
-            Dim page As New Bitmap(StiReport.PageWidth, StiReport.PageHeight)
+            Dim page As New Bitmap(StiReport.PageWidth * StiReport.Scale, StiReport.PageHeight * StiReport.Scale)
+            page.SetResolution(96 * StiReport.Scale, 96 * StiReport.Scale)
             _graphics = Graphics.FromImage(page)
+            _graphics.PageUnit = GraphicsUnit.Pixel
+            _graphics.ScaleTransform(StiReport.Scale, StiReport.Scale)
             _graphics.Clear(Color.White)
             _graphics.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias
             Pages.Add(page)
@@ -279,7 +283,8 @@ Namespace Report
             WindowState = FormWindowState.Maximized
             Dim pages As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .AutoScroll = True, .FlowDirection = FlowDirection.TopDown, .WrapContents = False, .BackColor = Color.Gray}
             For Each page As Bitmap In report.RenderedPages
-                pages.Controls.Add(New PictureBox With {.Image = page, .Size = page.Size, .Margin = New Padding(10)})
+                pages.Controls.Add(New PictureBox With {.Image = page, .SizeMode = PictureBoxSizeMode.Zoom, .Margin = New Padding(10),
+                    .Size = New Size(StiReport.PageWidth, StiReport.PageHeight)})
             Next
             Controls.Add(pages)
         End Sub
