@@ -174,6 +174,8 @@ Public Class Form1
         If MsgBox("آیا اطمینان دارید؟", MsgBoxStyle.YesNo Or MsgBoxStyle.Question Or MsgBoxStyle.MsgBoxRight Or MsgBoxStyle.MsgBoxRtlReading, "دقت") = MsgBoxResult.Yes Then
             AzmooonTableAdapter1.Delete_id(Val(txt_id.Text))
             AzmooonBindingSource.RemoveCurrent()
+            ' An unchanged row stays in the table as Deleted until its change is accepted.
+            DataSet1.azmooon.AcceptChanges()
             datagrid_radif()
         End If
     End Sub
@@ -192,6 +194,8 @@ Public Class Form1
     ''' </summary>
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         cmb_sarbarg.SelectedIndex = 0
+        ' Mono's binding cannot turn the Boolean language column into a CheckState by itself.
+        AddHandler CheckBoxfarsi.DataBindings("CheckState").Format, Sub(s, ev) If TypeOf ev.Value Is Boolean Then ev.Value = If(CBool(ev.Value), CheckState.Checked, CheckState.Unchecked)
         ' These folder names are relative, so they resolve against the current working directory,
         ' not Application.StartupPath.
         If Not Directory.Exists("data") Then
@@ -770,6 +774,8 @@ Public Class Form1
             ExamId = Val(frm.lbl_id.Text)
             AzmooonTableAdapter1.FillBy_gid(DataSet1.azmooon, ExamId)
             List_azmoonTableAdapter1.FillBy_id(DataSet1.list_azmoon, ExamId)
+            ' The exam's language applies even when the box already shows it.
+            CheckBoxfarsi_CheckedChanged(sender, e)
             datagrid_radif()
         End If
     End Sub

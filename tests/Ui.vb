@@ -114,7 +114,17 @@ Public Class Dialogs
         _errors.Add(e.Exception)
     End Sub
 
+    Private _until As Date = Date.Now.AddSeconds(60)
+
     Private Sub Tick(ByVal sender As Object, ByVal e As EventArgs)
+        If Date.Now > _until Then
+            ' A window left open by its answer: close it, so that the test fails instead of hanging.
+            _until = Date.Now.AddSeconds(5)
+            _errors.Add(New TimeoutException("A window stayed open"))
+            For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(w) w.Modal).ToArray()
+                f.Close()
+            Next
+        End If
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
             If Not f.Visible OrElse Not f.Modal OrElse Not _seen.Add(f) Then Continue For
             Dim field As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
