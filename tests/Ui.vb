@@ -105,13 +105,8 @@ Public Class Dialogs
     Public Sub New(ByVal ParamArray answers() As Action(Of Form))
         _answers = New Queue(Of Action(Of Form))(answers)
         _seen = New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)())
-        AddHandler Application.ThreadException, AddressOf OnThreadException
         AddHandler _timer.Tick, AddressOf Tick
         _timer.Start()
-    End Sub
-
-    Private Sub OnThreadException(ByVal sender As Object, ByVal e As Threading.ThreadExceptionEventArgs)
-        _errors.Add(e.Exception)
     End Sub
 
     Private _until As Date = Date.Now.AddSeconds(60)
@@ -135,7 +130,15 @@ Public Class Dialogs
                 Continue For
             End If
             ' Posted, so that a window that the answer opens is answered too.
-            f.BeginInvoke(_answers.Dequeue(), f)
+            Dim answer As Action(Of Form) = _answers.Dequeue()
+            f.BeginInvoke(New Action(Sub()
+                                         Try
+                                             answer(f)
+                                         Catch ex As Exception
+                                             _errors.Add(ex)
+                                             f.Close()
+                                         End Try
+                                     End Sub))
         Next
     End Sub
 
@@ -149,7 +152,6 @@ Public Class Dialogs
     Public Sub Dispose() Implements IDisposable.Dispose
         _timer.Stop()
         _timer.Dispose()
-        RemoveHandler Application.ThreadException, AddressOf OnThreadException
-        If _errors.Count > 0 Then Throw New AggregateException(_errors)
+        If _errors.Count > 0 Then Throw New AggregateException("Windows: " & String.Join(" | ", Shown), _errors)
     End Sub
 End Class
