@@ -18,7 +18,7 @@ Public Class frm_db
             End If
             ' This runs after the active check, so a missing file shows the not-found icon even
             ' for the active database.
-            If Not IO.File.Exists("data\" & DBListDataGridView.Rows(j).Cells(1).Value.ToString) Then
+            If Not IO.File.Exists(".\data\" & DBListDataGridView.Rows(j).Cells(1).Value.ToString) Then
                 DBListDataGridView.Rows(j).Cells(2).Value = My.Resources.f_notfound
             End If
         Next
@@ -41,7 +41,7 @@ Public Class frm_db
         msg = "برای حذف پایگاه داده اطمینان دارید؟" & vbCrLf & vbCrLf & "نام پایگاه داده : " & DbdescTextBox.Text
         If MsgBox(msg, MsgBoxStyle.MsgBoxRtlReading + MsgBoxStyle.Question + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.YesNo, "حذف") = MsgBoxResult.Yes Then
             ' The row is removed even when its file is already gone.
-            If IO.File.Exists("data\" & DbnameTextBox.Text) Then IO.File.Delete("data\" & DbnameTextBox.Text)
+            If IO.File.Exists(".\data\" & DbnameTextBox.Text) Then IO.File.Delete(".\data\" & DbnameTextBox.Text)
             DBListBindingSource.RemoveCurrent()
             DataSet1.DBList.WriteXml("file\db.arz")
         End If
@@ -49,7 +49,7 @@ Public Class frm_db
     End Sub
 
     Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
-        If Not IO.File.Exists("data\" & DbnameTextBox.Text) Then
+        If Not IO.File.Exists(".\data\" & DbnameTextBox.Text) Then
             MsgBox("فایل پایگاه داده پیدا نشد", MsgBoxStyle.Critical + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "هشدار")
             Exit Sub
         End If
@@ -78,7 +78,7 @@ tryNext: i += 1
             Else
                 DBListDataGridView.Rows(j).Cells(2).Value = My.Resources.f_disable
             End If
-            If Not IO.File.Exists("data\" & DBListDataGridView.Rows(j).Cells(1).Value.ToString) Then
+            If Not IO.File.Exists(".\data\" & DBListDataGridView.Rows(j).Cells(1).Value.ToString) Then
                 DBListDataGridView.Rows(j).Cells(2).Value = My.Resources.f_notfound
             End If
         Next
@@ -101,6 +101,8 @@ tryNext: i += 1
         If txt.Trim = "" Then Exit Sub
 
         DbdescTextBox.Text = txt
+        ' Mono's EndEdit does not take the text box's value itself, so it is written to the row.
+        DbdescTextBox.DataBindings("Text").WriteValue()
         ' The text box edit reaches the row only once the binding edit is ended.
         DBListBindingSource.EndEdit()
         DataSet1.DBList.AcceptChanges()
@@ -112,7 +114,7 @@ tryNext: i += 1
             Else
                 DBListDataGridView.Rows(j).Cells(2).Value = My.Resources.f_disable
             End If
-            If Not IO.File.Exists("data\" & DBListDataGridView.Rows(j).Cells(1).Value.ToString) Then
+            If Not IO.File.Exists(".\data\" & DBListDataGridView.Rows(j).Cells(1).Value.ToString) Then
                 DBListDataGridView.Rows(j).Cells(2).Value = My.Resources.f_notfound
             End If
         Next
