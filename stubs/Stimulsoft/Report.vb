@@ -280,6 +280,8 @@ Namespace Report
 
         Public Sub New(ByVal report As StiReport)
             Text = "پیش نمایش چاپ"
+            Size = New Size(StiReport.PageWidth + 60, 760)
+            StartPosition = FormStartPosition.CenterScreen
             WindowState = FormWindowState.Maximized
             Dim pages As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .AutoScroll = True, .FlowDirection = FlowDirection.TopDown, .WrapContents = False, .BackColor = Color.Gray}
             For Each page As Bitmap In report.RenderedPages
