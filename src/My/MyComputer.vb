@@ -1,7 +1,9 @@
-' Stand-in for one member of Visual Basic's run-time: under Mono,
-' My.Computer.FileSystem.DeleteFile(path, UIOption, RecycleOption) throws
-' DirectoryNotFoundException for any path. My.Computer.FileSystem here hands the calls that the
-' program makes to Microsoft.VisualBasic.FileIO.FileSystem, which deletes the file.
+' Stand-in for two members of Visual Basic's run-time that fail under Mono:
+' - My.Computer.FileSystem.DeleteFile(path, UIOption, RecycleOption) throws
+'   DirectoryNotFoundException for any path. My.Computer.FileSystem here hands the calls that the
+'   program makes to Microsoft.VisualBasic.FileIO.FileSystem, which deletes the file.
+' - My.Computer.Network.IsAvailable counts the loopback interface, so it is True without a
+'   network. Here, as on Windows, only an interface that is up and not loopback or tunnel counts.
 Namespace My
 
     Partial Friend Class MyComputer
@@ -9,6 +11,24 @@ Namespace My
         Public Shadows ReadOnly Property FileSystem() As MyFileSystem
             Get
                 Return New MyFileSystem()
+            End Get
+        End Property
+
+        Public Shadows ReadOnly Property Network() As MyNetwork
+            Get
+                Return New MyNetwork()
+            End Get
+        End Property
+    End Class
+
+    Friend Class MyNetwork
+
+        Public ReadOnly Property IsAvailable() As Boolean
+            Get
+                Return System.Net.NetworkInformation.NetworkInterface.GetAllNetworkInterfaces().Any(
+                    Function(n) n.OperationalStatus = System.Net.NetworkInformation.OperationalStatus.Up AndAlso
+                                n.NetworkInterfaceType <> System.Net.NetworkInformation.NetworkInterfaceType.Loopback AndAlso
+                                n.NetworkInterfaceType <> System.Net.NetworkInformation.NetworkInterfaceType.Tunnel)
             End Get
         End Property
     End Class
