@@ -134,6 +134,8 @@ Public Class DatabaseTests
         Assert.Empty(Directory.GetFiles("data", "*.arz"))
         Dim exams As DataTable = Query("data/azmoon.Ar", "SELECT l.listen, a.matn, a.barom, a.line_count FROM list_azmoon l JOIN azmooon a ON a.gid = l.ID ORDER BY l.ID, a.ID")
         Assert.Equal(4, exams.Rows.Count)
+        ' The COUNTER key of the new azmooon table numbers the imported questions.
+        Assert.Equal(0L, Scalar("SELECT COUNT(*) FROM azmooon WHERE ID IS NULL"))
         Assert.Equal({"هندسه", "هندسه 1", "1.5", "2"}, exams.Rows.Cast(Of DataRow)().First(Function(r) r(0).ToString() = "هندسه").ItemArray.Select(Function(v) v.ToString()))
         Assert.Equal(2, exams.Rows.Cast(Of DataRow)().Where(Function(r) r(0).ToString() = "فیزیک").Count())
     End Sub
