@@ -45,7 +45,6 @@ Namespace OleDb
     End Class
 
     Public Class OleDbCommand
-        Implements IDisposable
 
         Public Property CommandText As String
         Public Property Connection As OleDbConnection
@@ -89,8 +88,6 @@ Namespace OleDb
             Return Regex.Replace(sql, "\bCOUNTER\b", "INTEGER", RegexOptions.IgnoreCase)
         End Function
 
-        Public Sub Dispose() Implements IDisposable.Dispose
-        End Sub
     End Class
 
     ''' <summary>Values for a command's ? placeholders, in order; Jet binds them by position.</summary>
