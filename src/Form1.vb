@@ -236,6 +236,7 @@ Public Class Form1
         ExamId = 0
         AzmooonTableAdapter1.FillBy_gid(Me.DataSet1.azmooon, ExamId)
         List_azmoonTableAdapter1.FillBy_id(Me.DataSet1.list_azmoon, ExamId)
+        datagrid_radif()
     End Sub
 
     Private Sub ToolStripButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_info.Click
@@ -396,6 +397,8 @@ Public Class Form1
             For i As Integer = 0 To Me.DataSet1.azmooon.Rows.Count - 1
                 AzmooonTableAdapter1.Insert(ExamId, Me.DataSet1.azmooon.Rows(i).Item("matn").ToString(), CDec(Me.DataSet1.azmooon.Rows(i).Item("barom").ToString()), Val(Me.DataSet1.azmooon.Rows(i).Item("line_count").ToString()))
             Next
+            AzmooonTableAdapter1.FillBy_gid(DataSet1.azmooon, ExamId)
+            datagrid_radif()
             MsgBox("با موفقیت ذخیره شد", MsgBoxStyle.Information, "پیام")
         Else
 
@@ -808,6 +811,7 @@ Public Class Form1
                 ExamId = 0
                 AzmooonTableAdapter1.FillBy_gid(DataSet1.azmooon, ExamId)
                 List_azmoonTableAdapter1.FillBy_id(DataSet1.list_azmoon, ExamId)
+                datagrid_radif()
             End If
         End If
     End Sub

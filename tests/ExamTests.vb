@@ -91,18 +91,24 @@ Public Class ExamTests
         frm.RDB_english.Checked = True
         Add(frm, "q1", 2)
         Add(frm, "q2", 3)
+        Add(frm, "x", 4)
         Dim d As New Dialogs(Press("OK"))
         frm.btn_save.PerformClick()
         d.Dispose()
         Assert.Equal({"با موفقیت ذخیره شد"}, d.Shown)
         Assert.Equal(1L, Scalar("SELECT ID FROM list_azmoon WHERE listen = 'ریاضی پایه' AND school = 'مدرسه نمونه' AND language = 0"))
-        Assert.Equal(2L, Scalar("SELECT COUNT(*) FROM azmooon WHERE gid = 1"))
-
-        ' Saved: questions go to the database at once, and a later save updates the header.
-        Add(frm, "q3", 1)
         Assert.Equal(3L, Scalar("SELECT COUNT(*) FROM azmooon WHERE gid = 1"))
+
+        ' Saved: a delete, an edit and an add go to the database at once, and a later save updates the header.
+        frm.AzmooonBindingSource.Position = 2
+        Using New Dialogs(Press("Yes"))
+            frm.btn_del.PerformClick()
+        End Using
+        Assert.Equal(2L, Scalar("SELECT COUNT(*) FROM azmooon WHERE gid = 1"))
         Edit(frm, 0, "q1 edited")
         Assert.Equal("q1 edited", Scalar("SELECT matn FROM azmooon WHERE gid = 1 ORDER BY ID LIMIT 1").ToString().TrimEnd())
+        Add(frm, "q3", 1)
+        Assert.Equal(3L, Scalar("SELECT COUNT(*) FROM azmooon WHERE gid = 1"))
         frm.txt_dars.Text = "هندسه"
         Using New Dialogs(Press("OK"))
             frm.btn_save.PerformClick()
@@ -114,6 +120,7 @@ Public Class ExamTests
         frm.btn_clear.PerformClick()
         frm.RDB_farsi.Checked = True
         Assert.Equal(0, frm.DataGridView1.RowCount)
+        Assert.Equal({"0", "0"}, {frm.Label_tedad.Text, frm.Label_nomre.Text})
         Add(frm, "other", 1)
         frm.txt_dars.Text = "علوم"
         Using New Dialogs(Press("OK"))
