@@ -32,6 +32,7 @@ Public Class DatabaseTests
         Assert.Contains("پایگاه سوم", File.ReadAllText("file/db.arz"))
         Assert.EndsWith("[پایگاه داده: پایگاه سوم]", frm.Text)
         Assert.Equal(0, frm.DataGridView1.RowCount)
+        Assert.Equal({"0", "0"}, {frm.Label_tedad.Text, frm.Label_nomre.Text})
         ' The choice is saved and still active at the next start.
         Azemoon_drarotor.My.MySettings.Default.Reload()
         Assert.Equal("azmoon_1.Ar", Azemoon_drarotor.My.MySettings.Default.dbname)
@@ -88,10 +89,12 @@ Public Class DatabaseTests
         frm.Close()
         Azemoon_drarotor.My.MySettings.Default.Reload()
         Dim app As New Azemoon_drarotor.My.MyApplication()
-        Dim d As New Dialogs(Use(Of frm_db)(Sub(f) f.Close()))
+        Form1.dbtitle = Nothing
+        Dim d As New Dialogs(Use(Of frm_db)(Sub(f) f.ToolStripButton2.PerformClick()))
         GetType(Azemoon_drarotor.My.MyApplication).GetMethod("MyApplication_Startup", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(app, {app, Nothing})
         d.Dispose()
         Assert.Equal(0, d.Pending)
+        Assert.Equal("پایگاه پیش فرض", Form1.dbtitle)
     End Sub
 
     <Fact>

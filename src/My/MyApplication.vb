@@ -9,7 +9,7 @@ Namespace My
         Private Sub MyApplication_Startup(ByVal sender As Object, ByVal e As Microsoft.VisualBasic.ApplicationServices.StartupEventArgs) Handles Me.Startup
             If My.Settings.shoeLogin Then
                 Dim manage_db As New frm_db
-                manage_db.ShowDialog()
+                If manage_db.ShowDialog() = DialogResult.OK Then Form1.dbtitle = manage_db.DbdescTextBox.Text
             End If
         End Sub
 
