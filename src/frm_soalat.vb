@@ -202,7 +202,11 @@ Public Class frm_soalat
         obj.Tag = 2
 
         If obj.ShowDialog = Windows.Forms.DialogResult.OK Then
-            Me.SoalTableAdapter.Insert(CInt(txt_gid.Text), obj.Txt_matn.Text, Convert.ToDouble(obj.Numeric_barom.Value), Convert.ToInt32(obj.Numeric_line.Value), obj.GradeComboBox.SelectedIndex)
+            Dim str As String = obj.Txt_matn.Text
+            For x As Integer = 0 To Convert.ToInt32(obj.Numeric_line.Value)
+                str &= vbNewLine
+            Next
+            Me.SoalTableAdapter.Insert(CInt(txt_gid.Text), str, Convert.ToDouble(obj.Numeric_barom.Value), Convert.ToInt32(obj.Numeric_line.Value), obj.GradeComboBox.SelectedIndex)
             Me.SoalTableAdapter.FillBy_all(Me.DataSet1.soal, Val(txt_gid.Text))
         End If
     End Sub

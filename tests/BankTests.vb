@@ -59,6 +59,7 @@ Public Class BankTests
                                                  f.TextBox2.Text = ""
                                                  f.btn_new.PerformClick()
                                                  Assert.Equal(6, f.DataGridView2.RowCount)
+                                                 Assert.Equal("new one" & vbNewLine & vbNewLine, Scalar("SELECT matn FROM soal WHERE matn LIKE 'new one%'"))
                                                  f.SoalBindingSource.Position = 5
                                                  f.btn_edit.PerformClick()
                                                  f.SoalBindingSource.Position = 0
@@ -76,6 +77,7 @@ Public Class BankTests
                                              End Sub),
                              Use(Of frm_edit)(Sub(f)
                                                   f.Txt_matn.Text = "new one"
+                                                  f.Numeric_line.Value = 1
                                                   f.btn_save.PerformClick()
                                                   f.GradeComboBox.SelectedIndex = 2
                                                   f.btn_save.PerformClick()
