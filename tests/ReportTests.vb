@@ -1,5 +1,6 @@
 Imports System.IO.Compression
 Imports System.Reflection
+Imports System.Text.RegularExpressions
 Imports Azemoon_drarotor
 
 ''' <summary>Jobs 10 to 14: print preview, PDF and Word export, the header logo, the language.</summary>
@@ -13,6 +14,7 @@ Public Class ReportTests
         For Each q As String In {"سوال اول", "سوال دوم", "سوال سوم"}
             frm.Txt_matn.Text = q
             frm.Numeric_barom.Value = 2
+            frm.Numeric_line.Value = 2
             frm.btn_new.PerformClick()
         Next
         Return frm
@@ -28,7 +30,7 @@ Public Class ReportTests
         frm.CheckBox1.Checked = True
         Dim texts As List(Of String) = Nothing
         Using New Dialogs(Sub(f)
-                              texts = Report(frm).RenderedTexts.ToList()
+                              texts = Report(frm).RenderedTexts.OfType(Of String)().Select(Function(t) t.TrimEnd()).ToList()
                               f.Close()
                           End Sub)
             frm.btn_print.PerformClick()
@@ -66,9 +68,12 @@ Public Class ReportTests
     End Sub
 
     <Fact>
-    Sub WordExportWritesTheTextsInOrderWithoutTheScoreBox()
+    Sub WordExportWritesTheTextsInOrderWithAnswerSpaceAndLogoWithoutTheScoreBox()
         Dim frm As Form1 = ExamWithQuestions()
         frm.RDB_english.Checked = True
+        Dim logo As New Bitmap(40, 20)
+        Graphics.FromImage(logo).Clear(Color.Red)
+        modules.myArm = logo
         Dim file As String = Path.Combine(Path.GetTempPath(), "exam-test.docx")
         IO.File.Delete(file)
         Using New Dialogs(ChooseFile(file))
@@ -77,8 +82,16 @@ Public Class ReportTests
         Dim xml As String
         Using zip As ZipArchive = ZipFile.OpenRead(file), reader As New StreamReader(zip.GetEntry("word/document.xml").Open())
             xml = reader.ReadToEnd()
+            Using picture As New Bitmap(zip.Entries.Single(Function(e) e.FullName.EndsWith(".png")).Open())
+                Assert.Equal(Color.Red.ToArgb(), picture.GetPixel(picture.Width \ 2, picture.Height \ 2).ToArgb())
+            End Using
         End Using
         Assert.True(xml.IndexOf("سوال اول") < xml.IndexOf("سوال دوم") AndAlso xml.IndexOf("سوال دوم") < xml.IndexOf("سوال سوم"))
+        Assert.True(xml.IndexOf("<a:blip") < xml.IndexOf("Teacher:"))
+        ' Two blank lines leave three empty paragraphs before the score.
+        Dim paragraphs As List(Of String) = Regex.Matches(xml, "<w:p>.*?</w:p>").Cast(Of Match)().Select(Function(m) Regex.Replace(m.Value, "<[^>]+>", "")).ToList()
+        Dim first As Integer = paragraphs.IndexOf("سوال اول")
+        Assert.Equal({"", "", "", "2"}, paragraphs.Skip(first + 1).Take(4))
         Assert.Contains("Teacher:", xml)
         Assert.DoesNotContain("Total score", xml)
         frm.Close()

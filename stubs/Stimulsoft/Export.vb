@@ -5,6 +5,9 @@ Imports System.IO
 Imports DocumentFormat.OpenXml
 Imports DocumentFormat.OpenXml.Packaging
 Imports DocumentFormat.OpenXml.Wordprocessing
+Imports A = DocumentFormat.OpenXml.Drawing
+Imports DW = DocumentFormat.OpenXml.Drawing.Wordprocessing
+Imports PIC = DocumentFormat.OpenXml.Drawing.Pictures
 Imports PdfSharp.Drawing
 Imports PdfSharp.Pdf
 
@@ -31,12 +34,17 @@ Namespace Report.Export
     End Class
 
     Public Class StiWord2007ExportService
-        ''' <summary>Writes the rendered texts in order into a .docx file, a paragraph a line.</summary>
+        ''' <summary>Writes the rendered texts in order into a .docx file, a paragraph a line, and each image as a picture of its size on the page.</summary>
         Public Sub ExportWord(ByVal report As StiReport, ByVal fileName As String)
             Using document As WordprocessingDocument = WordprocessingDocument.Create(fileName, WordprocessingDocumentType.Document)
+                Dim main As MainDocumentPart = document.AddMainDocumentPart()
                 Dim body As New Body()
-                For Each text As String In report.RenderedTexts
-                    For Each line As String In text.Split({vbCrLf, vbLf}, StringSplitOptions.None)
+                For Each item As Object In report.RenderedTexts
+                    If TypeOf item Is Image Then
+                        body.Append(New Paragraph(New Run(Picture(main, DirectCast(item, Image)))))
+                        Continue For
+                    End If
+                    For Each line As String In DirectCast(item, String).Split({vbCrLf, vbLf}, StringSplitOptions.None)
                         Dim paragraph As New Paragraph()
                         Dim run As New Run(New Text(line) With {.Space = SpaceProcessingModeValues.Preserve})
                         If report.RightToLeft Then
@@ -47,9 +55,29 @@ Namespace Report.Export
                         body.Append(paragraph)
                     Next
                 Next
-                document.AddMainDocumentPart().Document = New Document(body)
+                main.Document = New Document(body)
             End Using
         End Sub
+
+        ''' <summary>An inline picture of the image, stored as a PNG part; a pixel is 9525 EMU.</summary>
+        Private Shared Function Picture(ByVal main As MainDocumentPart, ByVal image As Image) As Drawing
+            Dim part As ImagePart = main.AddImagePart(ImagePartType.Png)
+            Using stream As New MemoryStream()
+                image.Save(stream, ImageFormat.Png)
+                stream.Position = 0
+                part.FeedData(stream)
+            End Using
+            Dim cx As Long = image.Width * 9525L, cy As Long = image.Height * 9525L
+            Dim id As UInteger = CUInt(main.ImageParts.Count())
+            Return New Drawing(New DW.Inline(
+                New DW.Extent With {.Cx = cx, .Cy = cy},
+                New DW.DocProperties With {.Id = id, .Name = "Image" & id},
+                New A.Graphic(New A.GraphicData(New PIC.Picture(
+                    New PIC.NonVisualPictureProperties(New PIC.NonVisualDrawingProperties With {.Id = 0UI, .Name = "image" & id & ".png"}, New PIC.NonVisualPictureDrawingProperties()),
+                    New PIC.BlipFill(New A.Blip With {.Embed = main.GetIdOfPart(part)}, New A.Stretch(New A.FillRectangle())),
+                    New PIC.ShapeProperties(New A.Transform2D(New A.Offset With {.X = 0, .Y = 0}, New A.Extents With {.Cx = cx, .Cy = cy}),
+                                            New A.PresetGeometry With {.Preset = A.ShapeTypeValues.Rectangle}))) With {.Uri = "http://schemas.openxmlformats.org/drawingml/2006/picture"})))
+        End Function
     End Class
 
 End Namespace

@@ -35,7 +35,7 @@ Namespace Report
         Private _components As New List(Of Components.StiComponent)
         Private _regData As Object
         Private _pages As List(Of Bitmap)
-        Private _texts As List(Of String)
+        Private _texts As List(Of Object)
 
         Public Property EngineVersion As Engine.StiEngineVersion
         Public Property ReferencedAssemblies As String()
@@ -103,8 +103,8 @@ Namespace Report
             End Get
         End Property
 
-        ''' <summary>The rendered texts in page order.</summary>
-        Public ReadOnly Property RenderedTexts As List(Of String)
+        ''' <summary>The rendered texts, with their trailing blank lines, and images in page order.</summary>
+        Public ReadOnly Property RenderedTexts As List(Of Object)
             Get
                 If _texts Is Nothing Then Render()
                 Return _texts
@@ -144,7 +144,7 @@ Namespace Report
     ''' <summary>Draws rows of components onto A4 page images, starting a new page when one is full.</summary>
     Friend Class Renderer
         Public ReadOnly Pages As New List(Of Bitmap)
-        Public ReadOnly Texts As New List(Of String)
+        Public ReadOnly Texts As New List(Of Object)
         Private ReadOnly _report As StiReport
         Private _graphics As Graphics
         Private _y As Integer
@@ -203,7 +203,7 @@ Namespace Report
             f.Alignment = align
             _graphics.DrawString(text.TrimEnd(ControlChars.Cr, ControlChars.Lf), font, Brushes.Black, New RectangleF(cell.X + 3, cell.Y + 3, cell.Width - 6, cell.Height - 6), f)
             If border Then _graphics.DrawRectangle(Pens.Black, cell)
-            If text <> "" Then Texts.Add(text.TrimEnd(ControlChars.Cr, ControlChars.Lf))
+            If text <> "" Then Texts.Add(text)
         End Sub
 
         Public Sub Row(ByVal items As List(Of Components.StiComponent))
@@ -236,6 +236,7 @@ Namespace Report
                         Dim scale As Double = Math.Min(rects(i).Width / image.Width, rects(i).Height / image.Height)
                         Dim size As New Size(CInt(image.Width * scale), CInt(image.Height * scale))
                         _graphics.DrawImage(image, New Rectangle(rects(i).X + (rects(i).Width - size.Width) \ 2, rects(i).Y, size.Width, size.Height))
+                        Texts.Add(New Bitmap(image, size))
                     End If
                 Else
                     Dim text As Components.StiText = DirectCast(items(i), Components.StiText)
