@@ -44,7 +44,7 @@ Public Class frm_gorooh
                 Button1_Click(sender, e)
             Case Keys.Enter
                 If ListBox1.Items.Count > 0 Then
-                    Me.DialogResult = Windows.Forms.DialogResult.OK
+                    Button1_Click_1(sender, e)
                 End If
             Case Keys.Escape
                 Me.Close()

@@ -170,7 +170,8 @@ Public Class frm_soalat
             Case Keys.F4
                 btn_print_Click(sender, e)
             Case Keys.Delete
-
+                ' In a text box that takes typing, Delete removes a character, not the question.
+                If TypeOf Me.ActiveControl Is TextBox AndAlso Not CType(Me.ActiveControl, TextBox).ReadOnly Then Exit Select
                 btn_del_Click(sender, e)
             Case Keys.F5
 

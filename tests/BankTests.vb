@@ -26,7 +26,10 @@ Public Class BankTests
         Dim d As New Dialogs(Use(Of frm_gorooh)(Sub(f)
                                                     f.ToolStripButton1.PerformClick()
                                                     f.ListBox1.SelectedIndex = 0
-                                                    f.Button1.PerformClick()
+                                                    ' Enter without a level asks for one, as the button does.
+                                                    GetType(frm_gorooh).GetMethod("frm_gorooh_KeyDown", BindingFlags.NonPublic Or BindingFlags.Instance) _
+                                                        .Invoke(f, {f, New KeyEventArgs(Keys.Enter)})
+                                                    Assert.Equal(DialogResult.None, f.DialogResult)
                                                     f.ComboBox1.SelectedIndex = 1
                                                     f.Button1.PerformClick()
                                                 End Sub), Input("هندسه"), Press("OK"), Press("OK"))
@@ -56,6 +59,10 @@ Public Class BankTests
                                                  Assert.Equal(5, f.DataGridView2.RowCount)
                                                  f.TextBox2.Text = "easy"
                                                  Assert.Equal(2, f.DataGridView2.RowCount)
+                                                 ' Delete in the search box edits the text; in the grid it deletes the question.
+                                                 Dim keyDown As MethodInfo = GetType(frm_soalat).GetMethod("frm_soalat_KeyDown", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                                 f.ActiveControl = f.TextBox2
+                                                 keyDown.Invoke(f, {f, New KeyEventArgs(Keys.Delete)})
                                                  f.TextBox2.Text = ""
                                                  f.btn_new.PerformClick()
                                                  Assert.Equal(6, f.DataGridView2.RowCount)
@@ -63,7 +70,8 @@ Public Class BankTests
                                                  f.SoalBindingSource.Position = 5
                                                  f.btn_edit.PerformClick()
                                                  f.SoalBindingSource.Position = 0
-                                                 f.btn_del.PerformClick()
+                                                 f.ActiveControl = f.DataGridView2
+                                                 keyDown.Invoke(f, {f, New KeyEventArgs(Keys.Delete)})
                                                  f.DataGridView2.Rows(0).Cells("ch_soal").Value = True
                                                  f.DataGridView2.Rows(2).Cells("ch_soal").Value = True
                                                  f.btn_print.PerformClick()
