@@ -325,7 +325,6 @@ Partial Class Form1
         'Txt_modat
         '
         Me.Txt_modat.BackColor = System.Drawing.Color.White
-        Me.Txt_modat.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.GoroohBindingSource, "ID", True))
         Me.Txt_modat.DigitGrouping = False
         Me.Txt_modat.FocusColor = System.Drawing.Color.White
         Me.Txt_modat.JustNum = True

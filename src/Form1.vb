@@ -196,10 +196,10 @@ Public Class Form1
         cmb_sarbarg.SelectedIndex = 0
         ' Mono's binding cannot turn the Boolean language column into a CheckState by itself.
         AddHandler CheckBoxfarsi.DataBindings("CheckState").Format, Sub(s, ev) If TypeOf ev.Value Is Boolean Then ev.Value = If(CBool(ev.Value), CheckState.Checked, CheckState.Unchecked)
-        ' These folder names are relative, so they resolve against the current working directory,
-        ' not Application.StartupPath.
-        If Not Directory.Exists("data") Then
-            My.Computer.FileSystem.CreateDirectory("data")
+        ' The data folder is made beside the executable, where the database is written below. The
+        ' other folder names are relative, so they resolve against the current working directory.
+        If Not Directory.Exists(Application.StartupPath + "\data") Then
+            My.Computer.FileSystem.CreateDirectory(Application.StartupPath + "\data")
         End If
         If Not Directory.Exists("file") Then
             My.Computer.FileSystem.CreateDirectory("file")

@@ -91,6 +91,7 @@ Public Class frm_questions
                     tmp = tmp + vbCrLf
                 Next
             End If
+            frm.Dispose()
         End If
     End Sub
 
@@ -155,6 +156,7 @@ Public Class frm_questions
         If frm.ShowDialog = Windows.Forms.DialogResult.OK Then
 
         End If
+        frm.Dispose()
     End Sub
 
     Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click

@@ -149,7 +149,7 @@ Public Class txt
         Dim LenSo As Byte
         MlgToStr = (Microsoft.VisualBasic.Trim(Str(Number)))
         LenSo = Microsoft.VisualBasic.Len(MlgToStr)
-        If LenSo > 15 Then Adad_to_text = "بسيار بزرگ" : Exit Function
+        If LenSo > 15 Or Number >= 1.0E+15 Then Adad_to_text = "بسيار بزرگ" : Exit Function
         ' Left-pads to 15 characters so the text splits into five fixed groups. So(1) holds
         ' trillions and So(5) holds units.
         For I = 1 To 15 - LenSo
