@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports Azemoon_drarotor
 
-''' <summary>Jobs 15 to 17: adding to the question bank, the bank itself, automatic design.</summary>
+''' <summary>Adding to the question bank, the bank itself, automatic design.</summary>
 Public Class BankTests
 
     Private Shared Function Bank() As Form1

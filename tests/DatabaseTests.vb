@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports Azemoon_drarotor
 
-''' <summary>Jobs 18 to 20: the database manager, backup and restore, the schema upgrade.</summary>
+''' <summary>The database manager, backup and restore, the schema upgrade.</summary>
 Public Class DatabaseTests
 
     Private Shared Function Icons(ByVal f As frm_db) As Integer()

@@ -1,6 +1,6 @@
 Imports Mono.Data.Sqlite
 
-''' <summary>Reads and writes the test's database files directly, to set up and check the jobs.</summary>
+''' <summary>Reads and writes the test's database files directly, to set up and check what the program did.</summary>
 Public Module Db
     Public Function Query(ByVal file As String, ByVal sql As String) As DataTable
         Using con As New SqliteConnection("Data Source=" & file), adapter As New SqliteDataAdapter(sql, con)

@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports Azemoon_drarotor
 
-''' <summary>Jobs 2 to 9: questions of an exam, totals, save, load, new exam.</summary>
+''' <summary>Questions of an exam, totals, save, load, new exam.</summary>
 Public Class ExamTests
 
     Private Shared Sub Add(ByVal frm As Form1, ByVal text As String, ByVal barom As Decimal, Optional ByVal lines As Integer = 0)

@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports Azemoon_drarotor
 
-''' <summary>Jobs 13, 14 and 21 to 25: header logo, language, online, update, About, txt, errors.</summary>
+''' <summary>Header logo, language, online, update, About, txt, errors.</summary>
 Public Class FormTests
 
     Private Shared Function Field(ByVal frm As Form1, ByVal name As String) As Object

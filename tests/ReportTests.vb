@@ -3,7 +3,7 @@ Imports System.Reflection
 Imports System.Text.RegularExpressions
 Imports Azemoon_drarotor
 
-''' <summary>Jobs 10 to 14: print preview, PDF and Word export, the header logo, the language.</summary>
+''' <summary>Print preview, PDF and Word export, the header logo, the language.</summary>
 Public Class ReportTests
 
     Private Shared Function ExamWithQuestions() As Form1

@@ -1,6 +1,6 @@
 Imports Azemoon_drarotor
 
-''' <summary>Job 1: the start; job 25: an unhandled error.</summary>
+''' <summary>The start, and an unhandled error.</summary>
 Public Class StartTests
 
     <Fact>

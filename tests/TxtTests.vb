@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports Azemoon_drarotor
 
-''' <summary>Job 24: the txt control.</summary>
+''' <summary>The txt control.</summary>
 Public Class TxtTests
 
     Private Shared Sub Raise(ByVal box As txt, ByVal handler As String, ByVal e As EventArgs)
