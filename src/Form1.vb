@@ -25,7 +25,7 @@ Public Class Form1
         Label_tedad.Text = DataGridView1.RowCount.ToString()
     End Sub
 
-    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_new.Click
+    Private Sub btn_new_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_new.Click
         If Me.Txt_matn.TrimText = Nothing Then
             MsgBox("متن سوال را وارد کنید", MsgBoxStyle.Information, "پیام")
             Exit Sub
@@ -58,7 +58,7 @@ Public Class Form1
                     Numeric_barom.Value = 0.0
                     Numeric_line.Value = 0
                     DataGridView1.Enabled = True
-                    ' Edit mode disabled these controls in ToolStripButton7_Click. Both edit
+                    ' Edit mode disabled these controls in btn_edit_Click. Both edit
                     ' branches must re-enable the same set and clear isEdit, or the form stays
                     ' locked.
                     btn_clear.Enabled = True
@@ -116,7 +116,7 @@ Public Class Form1
     ''' Text_reshte, Text_date, Text_time, Text_modat, Text_dabir, Text_paye, Text10 and
     ''' ReportSummaryBand1. Every one of the four report templates must keep these names.
     ''' </summary>
-    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_print.Click
+    Private Sub btn_print_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_print.Click
         If DataGridView1.RowCount = 0 Then
             MsgBox("فاقد اطلاعات", MsgBoxStyle.Information, "پیام")
             Exit Sub
@@ -166,7 +166,7 @@ Public Class Form1
     ''' For an unsaved exam, txt_id holds the in-memory row ID. The delete call then targets that ID
     ''' in the database, and the bound row is removed from the table either way.
     ''' </summary>
-    Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_del.Click
+    Private Sub btn_del_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_del.Click
         If DataGridView1.RowCount = 0 Then
             MsgBox("فاقد اطلاعات", MsgBoxStyle.Information, "پیام")
             Exit Sub
@@ -184,7 +184,7 @@ Public Class Form1
     ''' SuppressKeyPress stops the Enter key from reaching the masked box. Focus then moves on as
     ''' with Tab.
     ''' </summary>
-    Private Sub MaskedTextBox1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Txt_date.KeyDown, Txt_time.KeyDown
+    Private Sub Txt_date_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Txt_date.KeyDown, Txt_time.KeyDown
         If e.KeyCode = Keys.Enter Then e.SuppressKeyPress = True : Me.ProcessTabKey(True)
     End Sub
     ''' <summary>
@@ -232,14 +232,14 @@ Public Class Form1
     ''' With ClearBeforeFill set, filling with ID 0 empties both tables. Every save shown here
     ''' assigns an ID of at least 1, so ID 0 never matches a saved exam.
     ''' </summary>
-    Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_clear.Click
+    Private Sub btn_clear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_clear.Click
         ExamId = 0
         AzmooonTableAdapter1.FillBy_gid(Me.DataSet1.azmooon, ExamId)
         List_azmoonTableAdapter1.FillBy_id(Me.DataSet1.list_azmoon, ExamId)
         datagrid_radif()
     End Sub
 
-    Private Sub ToolStripButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_info.Click
+    Private Sub btn_info_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_info.Click
 
     End Sub
 
@@ -354,7 +354,7 @@ Public Class Form1
     ''' Loads the selected question into the editors and locks every action that could change the
     ''' selection or the exam until the edit is saved by btn_new.
     ''' </summary>
-    Private Sub ToolStripButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_edit.Click
+    Private Sub btn_edit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_edit.Click
         If DataGridView1.RowCount = 0 Then
             MsgBox("فاقد اطلاعات", MsgBoxStyle.Information, "پیام")
             Exit Sub
@@ -384,7 +384,7 @@ Public Class Form1
     ''' in-memory question under that ID. From then on ExamId is non-zero, so questions go straight
     ''' to the database. That is why a later save only updates the header.
     ''' </summary>
-    Private Sub ToolStripButton1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_save.Click
+    Private Sub btn_save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_save.Click
         If DataGridView1.RowCount = 0 Then
 
             Exit Sub

@@ -13,7 +13,7 @@ Public Class Frm_auto
     ''' <summary>
     ''' Two radio buttons in one container switch together, so this one handler runs for both modes.
     ''' </summary>
-    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RDB_dasti.CheckedChanged
+    Private Sub RDB_dasti_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RDB_dasti.CheckedChanged
         If RDB_dasti.Checked = True Then
             Txt1.Enabled = False
             Txt1.Text = 0

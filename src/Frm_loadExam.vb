@@ -1,6 +1,6 @@
 Public Class Frm_loadExam
 
-    Private Sub Frm_backupRestore_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Frm_loadExam_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.List_azmoonTableAdapter.Fill(Me.DataSet1.list_azmoon)
 
     End Sub

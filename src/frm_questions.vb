@@ -3,7 +3,7 @@ Public Class frm_questions
 
     End Sub
 
-    Private Sub frm_soalat_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frm_questions_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 
@@ -117,7 +117,7 @@ Public Class frm_questions
         End If
     End Sub
 
-    Private Sub frm_soalat_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub frm_questions_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         ' KeyPreview is on, so these keys reach this handler whichever control has focus, Delete
         ' included.
         Select Case e.KeyCode
