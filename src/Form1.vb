@@ -305,9 +305,9 @@ Public Class Form1
             Exit Sub
         End If
         Dim item_text As New Stimulsoft.Report.Components.StiText
-        Dim item_imag As New Stimulsoft.Report.Components.StiImage
-        item_imag = CurrentReport.GetComponentByName("Image1")
-        item_imag.Image = myArm
+        Dim item_image As New Stimulsoft.Report.Components.StiImage
+        item_image = CurrentReport.GetComponentByName("Image1")
+        item_image.Image = myArm
         item_text = CurrentReport.GetComponentByName("Text_edare")
         item_text.Text = Txt_edare.Text
         item_text = CurrentReport.GetComponentByName("Text_madrase")
@@ -393,7 +393,7 @@ Public Class Form1
         If ExamId = 0 Then
             ' max_id is Nothing on an empty table, so the first exam saved gets ID 1.
             ExamId = List_azmoonTableAdapter1.max_id().GetValueOrDefault() + 1
-            List_azmoonTableAdapter1.Insert(ExamId, edare_name, Txt_edare.Text, Txt_madrase.Text, Txt_reshte.Text, Txt_date.Text, Txt_time.Text, Txt_paye.Text, Txt_dabir.Text, txt_dars.Text, persian_date_1391(), RDB_farsi.Checked)
+            List_azmoonTableAdapter1.Insert(ExamId, edare_name, Txt_edare.Text, Txt_madrase.Text, Txt_reshte.Text, Txt_date.Text, Txt_time.Text, Txt_paye.Text, Txt_dabir.Text, txt_dars.Text, persian_date(), RDB_farsi.Checked)
             For i As Integer = 0 To Me.DataSet1.azmooon.Rows.Count - 1
                 AzmooonTableAdapter1.Insert(ExamId, Me.DataSet1.azmooon.Rows(i).Item("matn").ToString(), CDec(Me.DataSet1.azmooon.Rows(i).Item("barom").ToString()), Val(Me.DataSet1.azmooon.Rows(i).Item("line_count").ToString()))
             Next
@@ -402,7 +402,7 @@ Public Class Form1
             MsgBox("با موفقیت ذخیره شد", MsgBoxStyle.Information, "پیام")
         Else
 
-            List_azmoonTableAdapter1.UpdateQuery(edare_name, Txt_edare.Text, Txt_madrase.Text, Txt_reshte.Text, Txt_date.Text, Txt_time.Text, Txt_paye.Text, Txt_dabir.Text, txt_dars.Text, persian_date_1391(), RDB_farsi.Checked, ExamId)
+            List_azmoonTableAdapter1.UpdateQuery(edare_name, Txt_edare.Text, Txt_madrase.Text, Txt_reshte.Text, Txt_date.Text, Txt_time.Text, Txt_paye.Text, Txt_dabir.Text, txt_dars.Text, persian_date(), RDB_farsi.Checked, ExamId)
             MsgBox("با موفقیت ذخیره شد", MsgBoxStyle.Information, "پیام")
         End If
 
@@ -519,7 +519,7 @@ Public Class Form1
         Me.Enabled = True
         lbl_splash.Hide()
         Timer1.Stop()
-        AddGrideColumn()
+        AddGradeColumn()
         AddTables()
 
     End Sub
@@ -598,7 +598,7 @@ Public Class Form1
     ''' column is missing, whatever the actual exception was. The column is then added and every
     ''' existing question gets grade 1, so rows read later are never left without a grade.
     ''' </summary>
-    Sub AddGrideColumn()
+    Sub AddGradeColumn()
 
         Dim con As New OleDbConnection(My.Settings.azmoonConnectionString)
         Dim cmd As New OleDbCommand("SELECT TOP 1 grade FROM soal", con)

@@ -102,18 +102,18 @@ Public Class Frm_auto
             Shuffle(answerList_e)
             ' Fills answerIDs with hard, then normal, then easy; the shuffle below mixes that
             ' order on the sheet.
-            Dim iiiii As Integer = 0
+            Dim slot As Integer = 0
             For i As Integer = 0 To NDD_hard.Value - 1
-                answerIDs(iiiii) = answerList_h(i)
-                iiiii = iiiii + 1
+                answerIDs(slot) = answerList_h(i)
+                slot = slot + 1
             Next
             For i As Integer = 0 To NDD_normal.Value - 1
-                answerIDs(iiiii) = answerList_n(i)
-                iiiii = iiiii + 1
+                answerIDs(slot) = answerList_n(i)
+                slot = slot + 1
             Next
             For i As Integer = 0 To NDD_easy.Value - 1
-                answerIDs(iiiii) = answerList_e(i)
-                iiiii = iiiii + 1
+                answerIDs(slot) = answerList_e(i)
+                slot = slot + 1
             Next
             Shuffle(answerIDs)
             ' The dialog must be shown with a Form1 as its owner.

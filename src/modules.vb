@@ -33,7 +33,7 @@ Public Module modules
     End Property
 
     ''' <summary>Today in the Persian calendar as yyyy/MM/dd, e.g. 1391/05/12.</summary>
-    Public Function persian_date_1391() As String
+    Public Function persian_date() As String
         Dim pc As New PersianCalendar()
         Dim today As Date = Date.Today
         Return String.Format("{0:0000}/{1:00}/{2:00}", pc.GetYear(today), pc.GetMonth(today), pc.GetDayOfMonth(today))
