@@ -122,8 +122,8 @@ Public Class Form1
             Exit Sub
         End If
 
-        Dim item_text As New Stimulsoft.Report.Components.StiText
-        Dim item_image As New Stimulsoft.Report.Components.StiImage
+        Dim item_text As Stimulsoft.Report.Components.StiText
+        Dim item_image As Stimulsoft.Report.Components.StiImage
         Dim item_summaryBand As Stimulsoft.Report.Components.StiReportSummaryBand
         item_image = CurrentReport.GetComponentByName("Image1")
         item_image.Image = myArm
@@ -148,7 +148,6 @@ Public Class Form1
         item_text = CurrentReport.GetComponentByName("Text10")
         item_text.Text = sarBarg
 
-        item_summaryBand = New Stimulsoft.Report.Components.StiReportSummaryBand
         item_summaryBand = CurrentReport.GetComponentByName("ReportSummaryBand1")
         ' The summary band is turned on or off on the shared report object. The choice therefore
         ' carries over to later exports until it is set again.
@@ -219,7 +218,7 @@ Public Class Form1
             End If
         End If
         ExamId = 0
-        Me.Text = Me.Text + "     نسخه: " & Application.ProductVersion.ToString()
+        Me.Text = Me.Text + "     نسخه: " & Application.ProductVersion
         Txt_edare.Text = edare_name
         Txt_madrase.Text = madrase_name
         Fa_language()
@@ -248,8 +247,8 @@ Public Class Form1
             MsgBox("فاقد اطلاعات", MsgBoxStyle.Information, "پیام")
             Exit Sub
         End If
-        Dim item_image As New Stimulsoft.Report.Components.StiImage
-        Dim item_text As New Stimulsoft.Report.Components.StiText
+        Dim item_image As Stimulsoft.Report.Components.StiImage
+        Dim item_text As Stimulsoft.Report.Components.StiText
         item_image = CurrentReport.GetComponentByName("Image1")
         item_image.Image = myArm
         item_text = CurrentReport.GetComponentByName("Text_edare")
@@ -272,10 +271,8 @@ Public Class Form1
         item_text.Text = "پایه: " + Txt_paye.Text
         item_text = CurrentReport.GetComponentByName("Text10")
         item_text.Text = sarBarg
-        Dim t As New Font("b nazanin", 12)
-        item_text = CurrentReport.GetComponentByName("Text10")
-        item_text.Font = t
-        Dim item_summaryBand As New Stimulsoft.Report.Components.StiReportSummaryBand
+        item_text.Font = New Font("b nazanin", 12)
+        Dim item_summaryBand As Stimulsoft.Report.Components.StiReportSummaryBand
         item_summaryBand = CurrentReport.GetComponentByName("ReportSummaryBand1")
         item_summaryBand.Enabled = CheckBox1.Checked
 
@@ -291,11 +288,10 @@ Public Class Form1
             ' contains the current questions.
             CurrentReport.RegData(DataSet1)
             CurrentReport.Render()
-            Dim FilePath = SaveFileDialog1.FileName
             PdfExportService.ExportPdf(CurrentReport, SaveFileDialog1.FileName)
             CurrentReport.ResetRenderedState()
             ' Opens Explorer with the exported file selected.
-            System.Diagnostics.Process.Start("explorer.exe", "/select," + FilePath)
+            System.Diagnostics.Process.Start("explorer.exe", "/select," + SaveFileDialog1.FileName)
         End If
     End Sub
 
@@ -304,8 +300,8 @@ Public Class Form1
             MsgBox("فاقد اطلاعات", MsgBoxStyle.Information, "پیام")
             Exit Sub
         End If
-        Dim item_text As New Stimulsoft.Report.Components.StiText
-        Dim item_image As New Stimulsoft.Report.Components.StiImage
+        Dim item_text As Stimulsoft.Report.Components.StiText
+        Dim item_image As Stimulsoft.Report.Components.StiImage
         item_image = CurrentReport.GetComponentByName("Image1")
         item_image.Image = myArm
         item_text = CurrentReport.GetComponentByName("Text_edare")
@@ -328,11 +324,9 @@ Public Class Form1
         item_text.Text = "پایه: " + Txt_paye.Text
         item_text = CurrentReport.GetComponentByName("Text10")
         item_text.Text = sarBarg
-        Dim t As New Font("b nazanin", 12)
-        item_text = CurrentReport.GetComponentByName("Text10")
-        item_text.Font = t
+        item_text.Font = New Font("b nazanin", 12)
 
-        Dim item_summaryBand As New Stimulsoft.Report.Components.StiReportSummaryBand
+        Dim item_summaryBand As Stimulsoft.Report.Components.StiReportSummaryBand
         item_summaryBand = CurrentReport.GetComponentByName("ReportSummaryBand1")
         item_summaryBand.Enabled = CheckBox1.Checked
         Dim SaveFileDialog1 As New SaveFileDialog
@@ -343,10 +337,9 @@ Public Class Form1
             Dim WordExportService As New Stimulsoft.Report.Export.StiWord2007ExportService
             CurrentReport.RegData(DataSet1)
             CurrentReport.Render()
-            Dim FilePath = SaveFileDialog1.FileName
             WordExportService.ExportWord(CurrentReport, SaveFileDialog1.FileName)
             CurrentReport.ResetRenderedState()
-            System.Diagnostics.Process.Start("explorer.exe", "/select," + FilePath)
+            System.Diagnostics.Process.Start("explorer.exe", "/select," + SaveFileDialog1.FileName)
         End If
     End Sub
 
@@ -362,7 +355,7 @@ Public Class Form1
 
         ' txt_matn_2 is bound to the current row's text. Trimming removes the trailing line breaks
         ' added as answer space.
-        Txt_matn.Text = txt_matn_2.Text.Trim().Trim()
+        Txt_matn.Text = txt_matn_2.Text.Trim()
         Numeric_line.Value = Val(txt_line_count2.Text)
         Numeric_barom.Value = Val(txt_barom_2.Text)
         btn_clear.Enabled = False
@@ -802,7 +795,7 @@ Public Class Form1
         Dim manage_db As New frm_db
         If manage_db.ShowDialog = Windows.Forms.DialogResult.OK Then
             Me.Text = "طراحی آزمونهای تشریحی شرکت نمونه"
-            Me.Text = Me.Text + "     نسخه: " & Application.ProductVersion.ToString()
+            Me.Text = Me.Text + "     نسخه: " & Application.ProductVersion
             Me.Text = Me.Text + "   [پایگاه داده: " + manage_db.DbdescTextBox.Text + "]"
             dbtitle = manage_db.DbdescTextBox.Text
             ' A different database makes the current ExamId meaningless, so the form switches to a

@@ -1,5 +1,3 @@
-Imports Azemoon_drarotor.modules
-Imports System.Security.Cryptography
 Public Class Frm_auto
     Private Sub Frm_auto_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Fill does not refresh the counts by itself here, so the handler is called directly to

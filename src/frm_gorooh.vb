@@ -92,13 +92,13 @@ Public Class frm_gorooh
         If ListBox1.Items.Count > 0 Then
             Dim i As Integer?
             ' If the count comes back null, i > 0 is not True, so the delete goes ahead.
-            i = SoalTableAdapter1.soalCountInGroup(Val(Txt1.IntValue))
+            i = SoalTableAdapter1.soalCountInGroup(Txt1.IntValue)
             If i > 0 Then
                 MsgBox("این گروه شامل زیر مجموعه میباشد، ابتدا زیر مجموعه ها را حذف کنید", vbInformation + MsgBoxRight + MsgBoxRtlReading, "حذف")
                 Exit Sub
             End If
             If MsgBox("برای حذف اطمینان دارید؟", vbQuestion + vbYesNo + MsgBoxRight + MsgBoxRtlReading, "حذف") = vbYes Then
-                Me.GoroohTableAdapter.DeleteQuery(Val(Txt1.IntValue))
+                Me.GoroohTableAdapter.DeleteQuery(Txt1.IntValue)
                 Me.GoroohTableAdapter.Fill(Me.DataSet1.gorooh)
             End If
         End If

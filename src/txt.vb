@@ -20,7 +20,7 @@ Public Class txt
 
 #End Region
 
-#Region "Fuctions"
+#Region "Functions"
 
 
 #Region "Convert number to text"
@@ -135,14 +135,14 @@ Public Class txt
 #End Region
 
 
-#Region "Convert number To Farshi Text"
+#Region "Convert number To Farsi Text"
     ''' <summary>
     ''' Spells a whole number of up to 15 digits. The sign is dropped, so the absolute value is
     ''' spelled. Longer input returns a fixed phrase instead of words.
     ''' </summary>
     Function Adad_to_text(ByVal Number As Double) As String
         If Number = 0 Then Adad_to_text = "صفر" : Exit Function
-        If Number < 0 Then Number *= -1 Else Number = Number
+        If Number < 0 Then Number *= -1
         Dim I As Byte
         Dim MlgToStr As String
         Dim So(5) As Double, AddAnd As Boolean
@@ -282,7 +282,7 @@ Public Class txt
     End Property
     Public ReadOnly Property TrimText() As String
         Get
-            Return Text.ToString.Trim
+            Return Text.Trim
         End Get
     End Property
 
