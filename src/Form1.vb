@@ -436,6 +436,7 @@ Public Class Form1
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         Dim frm As New Frm_testy
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
     ''' <summary>
     ''' Adds a question from outside this form. It follows the same rule as btn_new: in memory while
@@ -483,12 +484,14 @@ Public Class Form1
 
                 MsgBox("به بانک سوالات افزوده شد", MsgBoxStyle.Information, "پیام")
             End If
+            frm.Dispose()
         End If
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim frm As New frm_soalat
         frm.ShowDialog(Me)
+        frm.Dispose()
     End Sub
 
     ''' <summary>
@@ -538,6 +541,7 @@ Public Class Form1
     Private Sub ToolStripMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem5.Click
         Dim ab As New AboutBox1
         ab.ShowDialog()
+        ab.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem4.Click
@@ -643,6 +647,7 @@ Public Class Form1
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Dim frm As New Frm_auto
         frm.ShowDialog(Me)
+        frm.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem7.Click
@@ -774,6 +779,7 @@ Public Class Form1
             CheckBoxfarsi_CheckedChanged(sender, e)
             datagrid_radif()
         End If
+        frm.Dispose()
     End Sub
 
     ''' <summary>
@@ -807,6 +813,7 @@ Public Class Form1
                 datagrid_radif()
             End If
         End If
+        manage_db.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem9.Click
@@ -815,6 +822,7 @@ Public Class Form1
         Else
             Dim dbmanage As New AzmoonDBManager.Form1(My.Settings.dbname, dbtitle)
             dbmanage.ShowDialog()
+            dbmanage.Dispose()
         End If
 
     End Sub
@@ -822,6 +830,7 @@ Public Class Form1
     Private Sub ToolStripMenuItem10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem10.Click
         Dim up As New AzmoonDBManager.frm_programUpdate
         up.ShowDialog()
+        up.Dispose()
     End Sub
 
 End Class

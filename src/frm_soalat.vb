@@ -126,6 +126,7 @@ Public Class frm_soalat
 
                 Me.SoalTableAdapter.FillBy_all(Me.DataSet1.soal, Val(txt_gid.Text))
             End If
+            obj.Dispose()
         End If
     End Sub
 
@@ -210,6 +211,7 @@ Public Class frm_soalat
             Me.SoalTableAdapter.Insert(CInt(txt_gid.Text), str, Convert.ToDouble(obj.Numeric_barom.Value), Convert.ToInt32(obj.Numeric_line.Value), obj.GradeComboBox.SelectedIndex)
             Me.SoalTableAdapter.FillBy_all(Me.DataSet1.soal, Val(txt_gid.Text))
         End If
+        obj.Dispose()
     End Sub
 
     Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click

@@ -10,6 +10,7 @@ Namespace My
             If My.Settings.shoeLogin Then
                 Dim manage_db As New frm_db
                 If manage_db.ShowDialog() = DialogResult.OK Then Form1.dbtitle = manage_db.DbdescTextBox.Text
+                manage_db.Dispose()
             End If
         End Sub
 
